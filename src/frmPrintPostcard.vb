@@ -64,32 +64,28 @@ Public Class frmPrintPostcard
     Function ReadAppRegistry(ByVal SectionName As String, ByVal KeyName As String, _
                              ByVal KeyValue As String) As String
 
-        Dim strAppName, strSectionName, strKeyName As String
+        Dim strAppName As String
         Dim strValue As String
         strAppName = My.Application.Info.Title
-        strSectionName = SectionName
-        strKeyName = KeyName
 
         ' GetSetting returns "" for a missing key, so a key that was saved as empty is also reset
         ' to the default.
-        strValue = GetSetting(strAppName, strSectionName, strKeyName) 'read the registry key
+        strValue = GetSetting(strAppName, SectionName, KeyName) 'read the registry key
         If strValue = "" Then 'if registry key does not exist, write a new key value to the registry
-            SaveSetting(strAppName, strSectionName, strKeyName, KeyValue)
+            SaveSetting(strAppName, SectionName, KeyName, KeyValue)
         End If
 
         ' Reading the key back after the save means the caller always gets the stored string,
         ' never KeyValue directly.
-        Return GetSetting(strAppName, strSectionName, strKeyName)
+        Return GetSetting(strAppName, SectionName, KeyName)
     End Function
     Sub WriteAppRegistry(ByVal SectionName As String, ByVal KeyName As String, _
                          ByVal KeyValue As String)
 
-        Dim strAppName, strSectionName, strKeyName As String
+        Dim strAppName As String
         strAppName = My.Application.Info.Title
-        strSectionName = SectionName
-        strKeyName = KeyName
 
-        SaveSetting(strAppName, strSectionName, strKeyName, KeyValue)
+        SaveSetting(strAppName, SectionName, KeyName, KeyValue)
     End Sub
 
     Private Sub btnFont_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFont.Click
