@@ -102,10 +102,10 @@ Public Class frmPrintPostcard
         WriteAppRegistry("SetFont", "FontName", lblDataFont.Font.Name())
         WriteAppRegistry("SetFont", "FontSize", lblDataFont.Font.Size())
         ' Booleans are saved as "True" or "False", which Convert.ToBoolean in Load reads back.
-        WriteAppRegistry("SetFont", "FontBold", Convert.ToBoolean(lblDataFont.Font.Bold))
-        WriteAppRegistry("SetFont", "FontItalic", Convert.ToBoolean(lblDataFont.Font.Italic))
-        WriteAppRegistry("SetFont", "FontStrikeout", Convert.ToBoolean(lblDataFont.Font.Strikeout))
-        WriteAppRegistry("SetFont", "FontUnderline", Convert.ToBoolean(lblDataFont.Font.Underline))
+        WriteAppRegistry("SetFont", "FontBold", lblDataFont.Font.Bold)
+        WriteAppRegistry("SetFont", "FontItalic", lblDataFont.Font.Italic)
+        WriteAppRegistry("SetFont", "FontStrikeout", lblDataFont.Font.Strikeout)
+        WriteAppRegistry("SetFont", "FontUnderline", lblDataFont.Font.Underline)
     End Sub
     Private Sub btnFontChamp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFontChamp.Click
         Dim fd As New FontDialog
@@ -117,10 +117,10 @@ Public Class frmPrintPostcard
         End If
         WriteAppRegistry("SetFontChamp", "FontName", lblDataFontChamp.Font.Name())
         WriteAppRegistry("SetFontChamp", "FontSize", lblDataFontChamp.Font.Size())
-        WriteAppRegistry("SetFontChamp", "FontBold", Convert.ToBoolean(lblDataFontChamp.Font.Bold))
-        WriteAppRegistry("SetFontChamp", "FontItalic", Convert.ToBoolean(lblDataFontChamp.Font.Italic))
-        WriteAppRegistry("SetFontChamp", "FontStrikeout", Convert.ToBoolean(lblDataFontChamp.Font.Strikeout))
-        WriteAppRegistry("SetFontChamp", "FontUnderline", Convert.ToBoolean(lblDataFontChamp.Font.Underline))
+        WriteAppRegistry("SetFontChamp", "FontBold", lblDataFontChamp.Font.Bold)
+        WriteAppRegistry("SetFontChamp", "FontItalic", lblDataFontChamp.Font.Italic)
+        WriteAppRegistry("SetFontChamp", "FontStrikeout", lblDataFontChamp.Font.Strikeout)
+        WriteAppRegistry("SetFontChamp", "FontUnderline", lblDataFontChamp.Font.Underline)
 
     End Sub
     Private Sub frmPrintPostcard_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
