@@ -29,12 +29,11 @@ Public Class frmPrintPostcard
         lbUnderline As Byte = 0, lbStrikeout As Byte = 0
 
 
-        ' The values 1, 2, 4 and 8 match FontStyle Bold, Italic, Underline and Strikeout, so
-        ' Or-ing them gives the saved style. For example, bold with underline is 1 Or 4 = 5.
-        If Convert.ToBoolean(ReadAppRegistry("SetFont", "FontBold", "False")) Then lbBold = 1
-        If Convert.ToBoolean(ReadAppRegistry("SetFont", "FontItalic", "False")) Then lbItalic = 2
-        If Convert.ToBoolean(ReadAppRegistry("SetFont", "FontUnderline", "False")) Then lbUnderline = 4
-        If Convert.ToBoolean(ReadAppRegistry("SetFont", "FontStrikeout", "False")) Then lbStrikeout = 8
+        ' The FontStyle flags are Or-ed into the saved style: bold with underline is Bold Or Underline.
+        If Convert.ToBoolean(ReadAppRegistry("SetFont", "FontBold", "False")) Then lbBold = FontStyle.Bold
+        If Convert.ToBoolean(ReadAppRegistry("SetFont", "FontItalic", "False")) Then lbItalic = FontStyle.Italic
+        If Convert.ToBoolean(ReadAppRegistry("SetFont", "FontUnderline", "False")) Then lbUnderline = FontStyle.Underline
+        If Convert.ToBoolean(ReadAppRegistry("SetFont", "FontStrikeout", "False")) Then lbStrikeout = FontStyle.Strikeout
         lblDataFont.Font = New Font(lblDataFont.Font, lbBold Or lbItalic Or lbUnderline Or lbStrikeout)
         lblDataFont.Text = lblDataFont.Font.Name & ", " & lblDataFont.Font.Size
 
@@ -48,10 +47,10 @@ Public Class frmPrintPostcard
         lbStrikeout = 0
 
 
-        If Convert.ToBoolean(ReadAppRegistry("SetFontChamp", "FontBold", "False")) Then lbBold = 1
-        If Convert.ToBoolean(ReadAppRegistry("SetFontChamp", "FontItalic", "False")) Then lbItalic = 2
-        If Convert.ToBoolean(ReadAppRegistry("SetFontChamp", "FontUnderline", "False")) Then lbUnderline = 4
-        If Convert.ToBoolean(ReadAppRegistry("SetFontChamp", "FontStrikeout", "False")) Then lbStrikeout = 8
+        If Convert.ToBoolean(ReadAppRegistry("SetFontChamp", "FontBold", "False")) Then lbBold = FontStyle.Bold
+        If Convert.ToBoolean(ReadAppRegistry("SetFontChamp", "FontItalic", "False")) Then lbItalic = FontStyle.Italic
+        If Convert.ToBoolean(ReadAppRegistry("SetFontChamp", "FontUnderline", "False")) Then lbUnderline = FontStyle.Underline
+        If Convert.ToBoolean(ReadAppRegistry("SetFontChamp", "FontStrikeout", "False")) Then lbStrikeout = FontStyle.Strikeout
         lblDataFontChamp.Font = New Font(lblDataFontChamp.Font, lbBold Or lbItalic Or lbUnderline Or lbStrikeout)
         lblDataFontChamp.Text = lblDataFontChamp.Font.Name & ", " & lblDataFontChamp.Font.Size
 
